@@ -83,7 +83,7 @@ Public Class Main
 
     Private Sub CopyToClipboard()
         Clipboard.Clear()
-        Clipboard.SetText(txtGenPW.Text.ToString)
+        If txtGenPW.Text <> "" Then Clipboard.SetText(txtGenPW.Text.ToString)
     End Sub
 
     Private Sub cmdGenerate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGenerate.Click

@@ -75,6 +75,13 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub CopyToClipboardWithNothingShownEmptiesTheClipboard()
+        Clipboard.SetText("earlier")
+        Find(Of Button)("btnClipboard").PerformClick()
+        Assert.False(Clipboard.ContainsText())
+    End Sub
+
+    <Fact>
     Public Sub LinkOpensTheWebsiteInTheBrowser()
         Dim stubs = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs"))
         Dim log = Path.GetTempFileName()
