@@ -11,14 +11,13 @@ Public Class Main
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Value must lie within Minimum and Maximum when it is set, so the range is set first.
-        nrBox.Maximum = "20"
-        nrBox.Minimum = "4"
-        nrBox.Value = "6"
+        nrBox.Maximum = 20
+        nrBox.Minimum = 4
+        nrBox.Value = 6
         lblVersion.Text = "v2.1"
     End Sub
 
     Private Sub Generate()
-        Dim nrLetters As String
         Dim rnd As RandomNumberGenerator = RandomNumberGenerator.Create()
         Dim generatedPW As New Text.StringBuilder("")
         Dim CharCount As Integer
@@ -29,28 +28,27 @@ Public Class Main
         ' charactersets
         If cbCapitals.Checked Then
             btnGenerate.Enabled = True
-            outputKey = CStr(New String(outputKey) & New String(letters.ToUpper.ToCharArray)).ToCharArray
+            outputKey = (New String(outputKey) & letters.ToUpper).ToCharArray
         End If
 
         If cbLetters.Checked Then
             btnGenerate.Enabled = True
-            outputKey = CStr(New String(outputKey) & New String(letters.ToCharArray)).ToCharArray
+            outputKey = (New String(outputKey) & letters).ToCharArray
         End If
 
         If cbSpecialCharcter.Checked Then
             btnGenerate.Enabled = True
-            outputKey = CStr(New String(outputKey) & New String(specialCharacter.ToCharArray)).ToCharArray
+            outputKey = (New String(outputKey) & specialCharacter).ToCharArray
         End If
 
         If cbNumber.Checked Then
             btnGenerate.Enabled = True
-            outputKey = CStr(New String(outputKey) & New String(number.ToCharArray)).ToCharArray
+            outputKey = (New String(outputKey) & number).ToCharArray
         End If
         ' end characterset
 
         If Not New String(outputKey) = "" Then
-            nrLetters = nrBox.Value
-            For CharCount = 1 To CInt(nrLetters)
+            For CharCount = 1 To CInt(nrBox.Value)
                 ' Each character is drawn from the combined pool, so a group's share follows its
                 ' size.
                 generatedPW.Append(outputKey(NextIndex(rnd, outputKey.Count)))
@@ -83,7 +81,7 @@ Public Class Main
 
     Private Sub CopyToClipboard()
         Clipboard.Clear()
-        If txtGenPW.Text <> "" Then Clipboard.SetText(txtGenPW.Text.ToString)
+        If txtGenPW.Text <> "" Then Clipboard.SetText(txtGenPW.Text)
     End Sub
 
     Private Sub cmdGenerate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGenerate.Click
