@@ -6,8 +6,8 @@ Public Class Main
     Dim letters As String = "abcdefghijklmnopqrstuvwxyz"
     Dim number As String = "0123456789"
     Dim specialCharacter As String = "!§$%&/()=?`*'#+^°_-><|"
-    ' final output var
-    Dim outputKey As Char()
+    ' characters the password is drawn from
+    Dim characterPool As Char()
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Value must lie within Minimum and Maximum when it is set, so the range is set first.
@@ -23,35 +23,35 @@ Public Class Main
         Dim CharCount As Integer
 
         ' Reset on each call so the character sets from earlier clicks do not pile up.
-        outputKey = "".ToCharArray
+        characterPool = "".ToCharArray
 
         ' charactersets
         If cbCapitals.Checked Then
             btnGenerate.Enabled = True
-            outputKey = (New String(outputKey) & letters.ToUpper).ToCharArray
+            characterPool = (New String(characterPool) & letters.ToUpper).ToCharArray
         End If
 
         If cbLetters.Checked Then
             btnGenerate.Enabled = True
-            outputKey = (New String(outputKey) & letters).ToCharArray
+            characterPool = (New String(characterPool) & letters).ToCharArray
         End If
 
         If cbSpecialCharcter.Checked Then
             btnGenerate.Enabled = True
-            outputKey = (New String(outputKey) & specialCharacter).ToCharArray
+            characterPool = (New String(characterPool) & specialCharacter).ToCharArray
         End If
 
         If cbNumber.Checked Then
             btnGenerate.Enabled = True
-            outputKey = (New String(outputKey) & number).ToCharArray
+            characterPool = (New String(characterPool) & number).ToCharArray
         End If
         ' end characterset
 
-        If Not New String(outputKey) = "" Then
+        If Not New String(characterPool) = "" Then
             For CharCount = 1 To CInt(nrBox.Value)
                 ' Each character is drawn from the combined pool, so a group's share follows its
                 ' size.
-                generatedPW.Append(outputKey(NextIndex(rnd, outputKey.Count)))
+                generatedPW.Append(characterPool(NextIndex(rnd, characterPool.Count)))
             Next
 
             txtGenPW.Text = generatedPW.ToString
