@@ -9,7 +9,7 @@ Public Class Main
     ' characters the password is drawn from
     Dim characterPool As Char()
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Value must lie within Minimum and Maximum when it is set, so the range is set first.
         nrBox.Maximum = 20
         nrBox.Minimum = 4
@@ -84,7 +84,7 @@ Public Class Main
         If txtGenPW.Text <> "" Then Clipboard.SetText(txtGenPW.Text)
     End Sub
 
-    Private Sub cmdGenerate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGenerate.Click
+    Private Sub btnGenerate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGenerate.Click
         Call Generate()
     End Sub
 
